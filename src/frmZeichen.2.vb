@@ -1,0 +1,46 @@
+Imports DevComponents.DotNetBar
+
+Partial Public Class frmZeichen
+    Inherits DevComponents.DotNetBar.Metro.MetroForm
+
+    ''' <summary>
+    ''' The progress controls stay hidden until ButtonX1 starts the countdown.
+    ''' </summary>
+    Private Sub frmZeichen_Load(sender As Object, e As EventArgs)
+
+        Me.LabelX2.Visible = False
+        Me.lblProzent.Visible = False
+        Me.ProgressBarX1.Visible = False
+
+    End Sub
+
+
+    Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
+        Me.Close()
+    End Sub
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
+        Me.LabelX2.Visible = True
+        Me.lblProzent.Visible = True
+        Me.ProgressBarX1.Visible = True
+        Me.Timer1.Start()
+        Application.DoEvents()
+    End Sub
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Me.Cool += 1
+        Me.ProgressBarX1.Value += 1.45
+        Me.lblProzent.Text = CStr(Me.Cool) & "%"
+        If Me.Cool = 100 Then
+
+            Me.LabelX2.Visible = False
+            Me.lblProzent.Visible = False
+            Me.ProgressBarX1.Visible = False
+            Me.Timer1.Stop()
+            ' Saved before Close so that reaching 100 keeps the settings; ButtonX2 closes without
+            ' this save.
+            My.Settings.Save()
+            Me.Close()
+
+        End If
+
+    End Sub
+End Class

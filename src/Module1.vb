@@ -25,7 +25,7 @@ Module Module1
 
         'Download ausführen
         If My.Computer.Network.IsAvailable Then
-            My.Computer.Network.DownloadFile("https://www.update-server.example/update/sv_update.ini", Application.CommonAppDataPath & "sv_update.ini")
+            My.Computer.Network.DownloadFile(My.Settings.UpdateUrl, Application.CommonAppDataPath & "sv_update.ini")
 
             'Ini Datei öffnen und den Inhalt Auslesen und je nach Version laden und starten
             Dim dateiinhalt As String
@@ -66,7 +66,7 @@ Module Module1
 
         'Download ausführen
         If My.Computer.Network.IsAvailable Then
-            My.Computer.Network.DownloadFile("https://www.update-server.example/update/sv_update.ini", Application.CommonAppDataPath & "sv_update.ini")
+            My.Computer.Network.DownloadFile(My.Settings.UpdateUrl, Application.CommonAppDataPath & "sv_update.ini")
 
             'Ini Datei öffnen und den Inhalt Auslesen und je nach Version laden und starten
             Dim dateiinhalt As String

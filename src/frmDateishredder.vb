@@ -84,7 +84,9 @@ Public Class frmDateishredder
                 tmpStream.Flush()
                 tmpStream.Close()
 
-                My.Computer.FileSystem.DeleteFile(Filename, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                ' This overload deletes permanently without the shell's dialogs; the one with a UIOption
+                ' looks for a folder in Mono's VB runtime and fails on every file.
+                My.Computer.FileSystem.DeleteFile(Filename)
                 Timer1.Start()
                 Return True
             End If

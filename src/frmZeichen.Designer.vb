@@ -1,5 +1,9 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmZeichen
     Inherits DevComponents.DotNetBar.Metro.MetroForm
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
 
     'HINWEIS: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
@@ -2981,4 +2985,161 @@ Partial Class frmZeichen
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Zeichen2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    ''' <summary>
+    ''' Any code that raises ProgressBarX1 should keep lblProzent in step, because the two controls
+    ''' are separate and nothing in this declaration links the label text to the bar value.
+    ''' </summary>
+    Friend WithEvents ProgressBarX1 As DevComponents.DotNetBar.Controls.ProgressBarX
+    ''' <summary>
+    ''' Timer1 is a Windows Forms timer, so its Tick event runs on the UI thread and may update
+    ''' ProgressBarX1 and lblProzent directly without Invoke. Ticks are only raised while the
+    ''' message loop is free, so long work on the UI thread delays or merges them and the progress
+    ''' display lags accordingly.
+    ''' </summary>
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents lblProzent As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ReflectionLabel6 As DevComponents.DotNetBar.Controls.ReflectionLabel
+    Friend WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Zeichen1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Highlighter1 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents TextBoxX24 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX18 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Zeichen3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents TextBoxX27 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX28 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX28 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX29 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX29 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX30 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX31 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX31 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX32 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX32 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX33 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX33 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX34 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX34 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX35 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX35 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX36 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX36 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX37 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX26 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX27 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX6 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX7 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX8 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX9 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX10 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX11 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX13 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX14 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX15 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX16 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX17 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX19 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX20 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX21 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX22 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX23 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX25 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX37 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX38 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX38 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX39 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX39 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX40 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX40 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX41 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX66 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX67 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX67 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX68 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX68 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX69 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX69 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX70 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX70 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX71 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX56 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX57 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX57 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX58 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX58 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX59 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX59 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX60 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX60 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX61 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX61 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX62 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX62 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX63 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX63 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX64 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX64 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX65 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX65 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX66 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX46 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX47 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX47 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX48 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX48 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX49 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX49 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX50 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX50 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX51 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX51 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX52 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX52 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX53 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX53 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX54 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX54 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX55 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX55 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX56 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX41 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX42 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX42 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX43 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TextBoxX43 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX44 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Zeichen4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX45 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX46 As DevComponents.DotNetBar.LabelX
 End Class

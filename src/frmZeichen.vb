@@ -1,30 +1,53 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Imports DevComponents.DotNetBar
+
 Partial Public Class frmZeichen
     Inherits DevComponents.DotNetBar.Metro.MetroForm
 
-    'Wird vom Windows Form-Designer benötigt.
-    Private components As System.ComponentModel.IContainer
-
-    Friend WithEvents Zeichen2 As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
     ''' <summary>
-    ''' Any code that raises ProgressBarX1 should keep lblProzent in step, because the two controls
-    ''' are separate and nothing in this declaration links the label text to the bar value.
-    ''' </summary>
-    Friend WithEvents ProgressBarX1 As DevComponents.DotNetBar.Controls.ProgressBarX
-    ''' <summary>
-    ''' Timer1 is a Windows Forms timer, so its Tick event runs on the UI thread and may update
-    ''' ProgressBarX1 and lblProzent directly without Invoke. Ticks are only raised while the
-    ''' message loop is free, so long work on the UI thread delays or merges them and the progress
-    ''' display lags accordingly.
-    ''' </summary>
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents lblProzent As DevComponents.DotNetBar.LabelX
-
-    ''' <summary>
-    ''' Dim at class level makes this field Private and not WithEvents, so unlike the controls above
+    ''' Dim at class level makes this field Private and not WithEvents, so unlike the designer's controls
     ''' it cannot be reached from other forms in the assembly and raises no events. It starts at 0
     ''' for every new instance of the form.
     ''' </summary>
     Dim Cool As Integer
+
+    ''' <summary>
+    ''' The progress controls stay hidden until ButtonX1 starts the countdown.
+    ''' </summary>
+    Private Sub frmZeichen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Me.LabelX2.Visible = False
+        Me.lblProzent.Visible = False
+        Me.ProgressBarX1.Visible = False
+
+    End Sub
+
+
+    Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
+        Me.Close()
+    End Sub
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
+        Me.LabelX2.Visible = True
+        Me.lblProzent.Visible = True
+        Me.ProgressBarX1.Visible = True
+        Me.Timer1.Start()
+        Application.DoEvents()
+    End Sub
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Me.Cool += 1
+        Me.ProgressBarX1.Value += 1.45
+        Me.lblProzent.Text = CStr(Me.Cool) & "%"
+        If Me.Cool = 100 Then
+
+            Me.LabelX2.Visible = False
+            Me.lblProzent.Visible = False
+            Me.ProgressBarX1.Visible = False
+            Me.Timer1.Stop()
+            ' Saved before Close so that reaching 100 keeps the settings; ButtonX2 closes without
+            ' this save.
+            My.Settings.Save()
+            Me.Close()
+
+        End If
+
+    End Sub
 End Class

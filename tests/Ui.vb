@@ -41,13 +41,12 @@ Friend Module Ui
     ''' <summary>The version the program compares with the downloaded one.</summary>
     Public ReadOnly Property ProgramVersion As String
         Get
-            Return CType(GetType(Form1).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyInformationalVersionAttribute), False)(0), Reflection.AssemblyInformationalVersionAttribute).InformationalVersion
+            Return Application.ProductVersion
         End Get
     End Property
 
     Private Sub Start()
-        Server = New VersionServer(ProgramVersion)
-        Settings("UpdateUrl") = Server.Url
+        Server = New VersionServer(ProgramVersion, Settings.UpdateUrl)
         Settings.Lizenzcode = ""
         Settings.Kurzvor = 0
         Dim ready As New ManualResetEvent(False)
@@ -119,21 +118,15 @@ Friend Module Ui
     End Sub
 End Module
 
-''' <summary>A listener on 127.0.0.1 that answers every request with the version text.</summary>
+''' <summary>A listener at the program's UpdateUrl (127.0.0.1) that answers every request with the version text.</summary>
 Friend Class VersionServer
     Private ReadOnly listener As New HttpListener
     Public Property Version As String
     Public Property Requests As Integer
-    Public ReadOnly Url As String
 
-    Public Sub New(version As String)
+    Public Sub New(version As String, url As String)
         Me.Version = version
-        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
-        Url = "http://127.0.0.1:" & port & "/update/sv_update.ini"
-        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Prefixes.Add(New Uri(url).GetLeftPart(UriPartial.Authority) & "/")
         listener.Start()
         listener.BeginGetContext(AddressOf Serve, Nothing)
     End Sub

@@ -4,7 +4,6 @@ Public Class UpdateTests
     <Fact>
     Public Sub NewerVersionShowsUpdateAndMarksBothItems()
         Ui.Run(Sub()
-                   Settings("UpdateUrl") = Ui.Server.Url
                    Ui.Server.Version = "9.9.9"
                    Updatepruefung()
                    Assert.True(Forms.frmAutoUpdate.Visible)
@@ -18,7 +17,6 @@ Public Class UpdateTests
     <Fact>
     Public Sub SameVersionShowsNothingAtStartAndSaysSoWhenAsked()
         Ui.Run(Sub()
-                   Settings("UpdateUrl") = Ui.Server.Url
                    Ui.Server.Version = Ui.ProgramVersion
                    Forms.Form1.ButtonItem2.NotificationMarkText = ""
                    Forms.Form1.ButtonItem17.NotificationMarkText = ""

@@ -28,5 +28,6 @@ Public Class FolderTests
                    Assert.Equal(folder, form.txtUnBrowse.Text)
                    form.Close()
                End Sub)
+        Directory.Delete(folder, True)
     End Sub
 End Class

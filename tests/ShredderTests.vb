@@ -26,6 +26,7 @@ Public Class ShredderTests
                    Assert.Equal("", shredder.txtFilePath.Text)
                    shredder.Close()
                End Sub)
+        File.Delete(sameData)
     End Sub
 
     <Fact>

@@ -22,5 +22,6 @@ Public Class HandOnTests
             Assert.Equal("U2FsdGVkX1+geheim", lines(i + 1).TrimStart(ChrW(&HFEFF)))
         Next
         Assert.Matches("^notepad\.exe .+\.txt$", lines.First(Function(line) line.StartsWith("notepad.exe")))
+        File.Delete(log)
     End Sub
 End Class

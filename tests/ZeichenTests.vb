@@ -2,8 +2,13 @@
 Public Class ZeichenTests
 
     <Fact>
-    Public Sub EditedBoxIsSavedBySpeichern()
-        Dim before = Settings.Z_A
+    Public Sub EditedBoxIsSavedBySpeichernAndTheOthersKeepTheirDefaults()
+        ' A new user: the file that Mono's settings provider names once a setting is read goes, as an
+        ' earlier run may have left empty values in it.
+        Dim unused = Settings.Z_A
+        Dim provider = GetType(Configuration.LocalFileSettingsProvider).Assembly.GetType("System.Configuration.CustomizableFileSettingsProvider")
+        IO.File.Delete(provider.GetProperty("UserLocalFullPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+        Settings.Reload()
         Ui.Run(Sub()
                    Dim form = Forms.frmZeichen
                    form.Show(Forms.Form1)
@@ -18,8 +23,8 @@ Public Class ZeichenTests
                End Sub)
         Settings.Reload()
         Assert.Equal("#", Settings.Z_A)
-        Settings.Z_A = before
-        Settings.Save()
+        Assert.Equal("B", Settings.Z_B)
+        Settings.Reset()
     End Sub
 
     <Fact>

@@ -13,10 +13,10 @@ Module ModEinf
                              Optional ByVal sBody As String = "")
         Dim sAllParam As String = ""
 
-        If sSubject.Length > 0 Then AddMailParam(sAllParam, "subject=" & sSubject)
-        ' Only line-break characters in the body are percent-encoded; all other text, including
-        ' recipient and subject, goes into the URI as it is.
-        If sBody.Length > 0 Then AddMailParam(sAllParam, "body=" & sBody.Replace(vbLf, "%0d").Replace(vbCr, "%0a"))
+        ' Subject and body are percent-encoded (a line break as %0D%0A); the recipient goes into
+        ' the URI as it is.
+        If sSubject.Length > 0 Then AddMailParam(sAllParam, "subject=" & Uri.EscapeDataString(sSubject))
+        If sBody.Length > 0 Then AddMailParam(sAllParam, "body=" & Uri.EscapeDataString(sBody))
 
         Process.Start("mailto: " & sRecipient & sAllParam)
     End Sub

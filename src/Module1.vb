@@ -30,7 +30,7 @@ Module Module1
             'Ini Datei öffnen und den Inhalt Auslesen und je nach Version laden und starten
             Dim dateiinhalt As String
             dateiinhalt = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "sv_update.ini")
-            If dateiinhalt > Application.ProductVersion Then
+            If New Version(dateiinhalt.Trim()) > My.Application.Info.Version Then
                 ' Chr(34) supplies the quotes for the markup attributes, and the downloaded text
                 ' is placed between the tags as it is.
                 frmAutoUpdate.lblOnline.Text = "<b><font size=" & Chr(34) & "+10" & Chr(34) & ">" &
@@ -72,7 +72,7 @@ Module Module1
             Dim dateiinhalt As String
 
             dateiinhalt = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "sv_update.ini")
-            If dateiinhalt > Application.ProductVersion Then
+            If New Version(dateiinhalt.Trim()) > My.Application.Info.Version Then
                 frmAutoUpdate.lblOnline.Text = "<b><font size=" & Chr(34) & "+10" & Chr(34) & ">" &
                                      "<font color=" & Chr(34) & "#B02B2C" & Chr(34) & ">" & dateiinhalt &
                                      "</font></font></b>"

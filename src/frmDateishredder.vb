@@ -45,8 +45,8 @@ Public Class frmDateishredder
 
     ''' <summary>
     ''' Overwrites the file with zeros in place, then deletes it permanently, bypassing the recycle
-    ''' bin. Returns False when the file is missing or a step throws; on success the UI is restored
-    ''' later by Timer1.
+    ''' bin. Returns False when the file is missing or a step throws, which the user is told; on
+    ''' success the UI is restored later by Timer1.
     ''' </summary>
     Public Function KillFile(ByVal Filename As String) As Boolean
         Try
@@ -61,28 +61,28 @@ Public Class frmDateishredder
                 Dim fi As New IO.FileInfo(Filename)
 
                 Dim lngLen As Long = fi.Length
-                Dim tmpStream As IO.FileStream
 
                 ' OpenWrite does not truncate, so writing exactly lngLen bytes covers the old
                 ' contents without changing the length. An empty file skips the loop and is only
                 ' deleted.
-                tmpStream = fi.OpenWrite
+                ' The stream is closed also when a write fails.
+                Using tmpStream As IO.FileStream = fi.OpenWrite
 
-                While lngPos < lngLen
-                    Dim lngWrite As Long = lngLen - lngPos
-                    If lngWrite > bytNew.Length Then
-                        lngWrite = bytNew.Length
-                    End If
+                    While lngPos < lngLen
+                        Dim lngWrite As Long = lngLen - lngPos
+                        If lngWrite > bytNew.Length Then
+                            lngWrite = bytNew.Length
+                        End If
 
-                    ' lngWrite never exceeds 2048 here, so CInt cannot overflow.
-                    tmpStream.Write(bytNew, 0, CInt(lngWrite))
+                        ' lngWrite never exceeds 2048 here, so CInt cannot overflow.
+                        tmpStream.Write(bytNew, 0, CInt(lngWrite))
 
-                    lngPos += lngWrite
-                End While
+                        lngPos += lngWrite
+                    End While
 
-                ' Pushes the buffered zeros out to the file before it is deleted.
-                tmpStream.Flush()
-                tmpStream.Close()
+                    ' Pushes the buffered zeros out to the file before it is deleted.
+                    tmpStream.Flush()
+                End Using
 
                 ' This overload deletes permanently without the shell's dialogs; the one with a UIOption
                 ' looks for a folder in Mono's VB runtime and fails on every file.
@@ -95,6 +95,7 @@ Public Class frmDateishredder
             Me.ButtonX1.Enabled = True
             Me.ProgressBarX1.Visible = False
             Me.Cursor = Cursors.Default
+            MessageBoxEx.Show(Me, "Die Datei konnte nicht vernichtet werden." & vbNewLine & vbNewLine & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End Try
     End Function

@@ -37,8 +37,9 @@ Public Class frmOrdner
             .ShowNewFolderButton = True
             .Description = "Wählen Sie einen Ordner aus, den Sie schützen möchten."
         End With
-        ' On Cancel nothing is renamed and only the progress bar is reset.
-        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        ' On Cancel, or for a drive root, which has no parent and cannot be renamed, nothing is
+        ' renamed and only the progress bar is reset.
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath).Parent IsNot Nothing Then
             Dim folder As New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath)
             Dim cfolder = folder.Parent.FullName & folder.Name
             ' The progress values are fixed steps. Each Sleep blocks the UI thread for one second.
@@ -46,7 +47,7 @@ Public Class frmOrdner
             Threading.Thread.Sleep(1000)
             ' Any path containing ".{" counts as already suffixed.
             If FolderBrowserDialog1.SelectedPath.LastIndexOf(".{") = -1 Then
-                If Not folder.Root.Equals(folder.Parent.FullName) Then
+                If Not folder.Root.FullName.Equals(folder.Parent.FullName) Then
                     folder.MoveTo(folder.Parent.FullName & "\" & folder.Name & status)
                 Else
                     folder.MoveTo(folder.Parent.FullName & folder.Name & status)
@@ -76,18 +77,14 @@ Public Class frmOrdner
             .ShowNewFolderButton = False
             .Description = "Wählen Sie einen geschützten Ordner aus. Ein geschützter Ordner wird als Schloss-Symbol angezeigt."
         End With
-        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath).Parent IsNot Nothing Then
             Dim nfolder As New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath)
             Dim cfolder = nfolder.Parent.FullName & nfolder.Name
             ProgressBarX1.Value = 40
             Threading.Thread.Sleep(1000)
             ProgressBarX1.Value = 100
+            ' An ordinary folder is already released, so it keeps its name.
             If FolderBrowserDialog1.SelectedPath.LastIndexOf(".{") = -1 Then
-                If Not nfolder.Root.Equals(nfolder.Parent.FullName) Then
-                    nfolder.MoveTo(nfolder.Parent.FullName & "\" & nfolder.Name & status)
-                Else
-                    nfolder.MoveTo(nfolder.Parent.FullName & nfolder.Name & status)
-                End If
                 txtUnBrowse.Text = FolderBrowserDialog1.SelectedPath
                 ProgressBarX1.Value = 75
                 Threading.Thread.Sleep(1000)

@@ -12,28 +12,28 @@ Public Class frmPWneu
     End Sub
 
 #Region "ListView - LoadSave"
-    'Code for reading the list from a file
+    'Code for reading the list from a file, each field decrypted
     Function ListViewLoad(ByRef LstVw As ListView, ByVal Path As String)
         Dim intCs As Integer = LstVw.Columns.Count
         FileOpen(1, Path, OpenMode.Input)
         Dim LstItms As ListView.ListViewItemCollection = LstVw.Items
         Do Until EOF(1)
             Dim strItms() As String = Split(LineInput(1), "#~~#")
-            Dim nLsVw_itm As ListViewItem = LstItms.Add(strItms(0), strItms(1))
+            Dim nLsVw_itm As ListViewItem = LstItms.Add(KeyOff1(strItms(0)), KeyOff1(strItms(1)))
             For i As Integer = 2 To intCs
-                nLsVw_itm.SubItems.Add(strItms(i))
+                nLsVw_itm.SubItems.Add(KeyOff1(strItms(i)))
             Next
         Loop
         LstItms = Nothing
         FileClose(1)
     End Function
-    'Code for writing the list into a file
+    'Code for writing the list into a file, each field encrypted
     Function ListViewSave(ByRef LstVw As ListView, ByVal Path As String)
         Dim strAll As String = ""
         For i As Integer = 0 To LstVw.Items.Count - 1
-            strAll = strAll & LstVw.Items(i).Text & "#~~#" 'adds each row
+            strAll = strAll & KeyOn1(LstVw.Items(i).Text) & "#~~#" 'adds each row
             For a As Integer = 0 To LstVw.Items(i).SubItems.Count - 1
-                strAll = strAll & LstVw.Items(i).SubItems(a).Text & "#~~#" 'adds each subitem
+                strAll = strAll & KeyOn1(LstVw.Items(i).SubItems(a).Text) & "#~~#" 'adds each subitem
             Next
             strAll = strAll & vbCrLf 'seperate lines
         Next

@@ -30,4 +30,29 @@ Public Class FolderTests
                End Sub)
         Directory.Delete(folder, True)
     End Sub
+
+    <Fact>
+    Public Sub ADriveRootIsNotRenamedAndOpenLeavesAnOrdinaryFolderAsItIs()
+        Dim folder = Path.Combine(Path.GetTempPath(), "Daten" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Ui.Run(Sub()
+                   Dim form = Forms.frmOrdner
+                   form.Show(Forms.Form1)
+                   Dim answered = 0
+                   form.FolderBrowserDialog1.SelectedPath = Path.GetPathRoot(folder)
+                   Ui.Answer(DialogResult.OK, Sub(window) answered += 1)
+                   form.ButtonX5.PerformClick()
+                   form.TabControl1.SelectedTabIndex = 1
+                   Ui.Answer(DialogResult.OK, Sub(window) answered += 1)
+                   form.ButtonX4.PerformClick()
+
+                   form.FolderBrowserDialog1.SelectedPath = folder
+                   Ui.Answer(DialogResult.OK, Sub(window) answered += 1)
+                   form.ButtonX4.PerformClick()
+                   Assert.Equal(3, answered)
+                   Assert.Equal({folder}, Directory.GetDirectories(Path.GetTempPath(), Path.GetFileName(folder) & "*"))
+                   form.Close()
+               End Sub)
+        Directory.Delete(folder, True)
+    End Sub
 End Class

@@ -30,15 +30,29 @@ Public Class ShredderTests
     End Sub
 
     <Fact>
-    Public Sub MissingFileChangesNothing()
-        Ui.Run(Sub()
-                   Dim shredder = Forms.frmDateishredder
-                   shredder.Show(Forms.Form1)
-                   shredder.txtFilePath.Text = Path.Combine(Path.GetTempPath(), "gibt-es-nicht.txt")
-                   shredder.ButtonX1.PerformClick()
-                   Assert.True(shredder.ButtonX1.Enabled)
-                   Assert.False(shredder.Timer1.Enabled)
-                   shredder.Close()
-               End Sub)
+    Public Sub MissingFileChangesNothingAndAFileInUseIsKeptWithAMessage()
+        Dim target = Path.GetTempFileName()
+        File.WriteAllText(target, "streng geheim")
+        Using inUse As New FileStream(target, FileMode.Open, FileAccess.Read, FileShare.None)
+            Ui.Run(Sub()
+                       Dim shredder = Forms.frmDateishredder
+                       shredder.Show(Forms.Form1)
+                       shredder.txtFilePath.Text = Path.Combine(Path.GetTempPath(), "gibt-es-nicht.txt")
+                       shredder.ButtonX1.PerformClick()
+                       Assert.True(shredder.ButtonX1.Enabled)
+                       Assert.False(shredder.Timer1.Enabled)
+
+                       shredder.txtFilePath.Text = target
+                       Dim told As String = ""
+                       Ui.Answer(DialogResult.OK, Sub(window) told = window.Text)
+                       shredder.ButtonX1.PerformClick()
+                       Assert.Equal("Fehler", told)
+                       Assert.True(shredder.ButtonX1.Enabled)
+                       Assert.False(shredder.Timer1.Enabled)
+                       shredder.Close()
+                   End Sub)
+        End Using
+        Assert.Equal("streng geheim", File.ReadAllText(target))
+        File.Delete(target)
     End Sub
 End Class

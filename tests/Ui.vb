@@ -41,7 +41,7 @@ Friend Module Ui
     ''' <summary>The version the program compares with the downloaded one.</summary>
     Public ReadOnly Property ProgramVersion As String
         Get
-            Return Application.ProductVersion
+            Return Global.Streng_vertraulich.My.MyProject.Application.Info.Version.ToString()
         End Get
     End Property
 

@@ -25,6 +25,10 @@ Public Class UpdateTests
                    Assert.Equal(requests + 1, Ui.Server.Requests)
                    Assert.Empty(Application.OpenForms.OfType(Of frmAutoUpdate)())
                    Assert.Equal("", Forms.Form1.ButtonItem2.NotificationMarkText)
+                   ' A version file that ends with a line break holds the same version.
+                   Ui.Server.Version = Ui.ProgramVersion & vbCrLf
+                   Updatepruefung()
+                   Assert.Empty(Application.OpenForms.OfType(Of frmAutoUpdate)())
 
                    Dim shown As Form = Nothing
                    Ui.Answer(DialogResult.OK, Sub(window) shown = window)

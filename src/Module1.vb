@@ -30,7 +30,9 @@ Module Module1
             'Ini Datei öffnen und den Inhalt Auslesen und je nach Version laden und starten
             Dim dateiinhalt As String
             dateiinhalt = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "sv_update.ini")
-            If New Version(dateiinhalt.Trim()) > My.Application.Info.Version Then
+            ' A text that is no version counts as no newer version.
+            Dim neueVersion As Version = Nothing
+            If Version.TryParse(dateiinhalt.Trim(), neueVersion) AndAlso neueVersion > My.Application.Info.Version Then
                 ' Chr(34) supplies the quotes for the markup attributes, and the downloaded text
                 ' is placed between the tags as it is.
                 frmAutoUpdate.lblOnline.Text = "<b><font size=" & Chr(34) & "+10" & Chr(34) & ">" &
@@ -72,7 +74,9 @@ Module Module1
             Dim dateiinhalt As String
 
             dateiinhalt = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "sv_update.ini")
-            If New Version(dateiinhalt.Trim()) > My.Application.Info.Version Then
+            ' A text that is no version counts as no newer version.
+            Dim neueVersion As Version = Nothing
+            If Version.TryParse(dateiinhalt.Trim(), neueVersion) AndAlso neueVersion > My.Application.Info.Version Then
                 frmAutoUpdate.lblOnline.Text = "<b><font size=" & Chr(34) & "+10" & Chr(34) & ">" &
                                      "<font color=" & Chr(34) & "#B02B2C" & Chr(34) & ">" & dateiinhalt &
                                      "</font></font></b>"

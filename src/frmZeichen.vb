@@ -8,7 +8,7 @@ Partial Public Class frmZeichen
     ''' it cannot be reached from other forms in the assembly and raises no events. It starts at 0
     ''' for every new instance of the form.
     ''' </summary>
-    Dim Cool As Integer
+    Dim Prozent As Integer
 
     ''' <summary>
     ''' The progress controls stay hidden until ButtonX1 starts the countdown.
@@ -33,10 +33,10 @@ Partial Public Class frmZeichen
         Application.DoEvents()
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Me.Cool += 1
+        Me.Prozent += 1
         Me.ProgressBarX1.Value += 1.45
-        Me.lblProzent.Text = CStr(Me.Cool) & "%"
-        If Me.Cool = 100 Then
+        Me.lblProzent.Text = CStr(Me.Prozent) & "%"
+        If Me.Prozent = 100 Then
 
             Me.LabelX2.Visible = False
             Me.lblProzent.Visible = False

@@ -41,7 +41,6 @@ Public Class frmOrdner
         ' renamed and only the progress bar is reset.
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath).Parent IsNot Nothing Then
             Dim folder As New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath)
-            Dim cfolder = folder.Parent.FullName & folder.Name
             ' The progress values are fixed steps. Each Sleep blocks the UI thread for one second.
             ProgressBarX1.Value = 40
             Threading.Thread.Sleep(1000)
@@ -79,7 +78,6 @@ Public Class frmOrdner
         End With
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath).Parent IsNot Nothing Then
             Dim nfolder As New System.IO.DirectoryInfo(FolderBrowserDialog1.SelectedPath)
-            Dim cfolder = nfolder.Parent.FullName & nfolder.Name
             ProgressBarX1.Value = 40
             Threading.Thread.Sleep(1000)
             ProgressBarX1.Value = 100
